@@ -39,10 +39,10 @@ Public Class WithGameTests
 
     <Fact>
     Public Sub GravityEditorReadsAndWrites()
-        Game.Ask("setf 68F5F0 0.008")
+        Game.Ask("setf 68F5F0 0.5")
         Dim Form = ShownForm1()
         Form.Button2.PerformClick()
-        Assert.Equal(CDbl(0.008F).ToString(), Form.TextBox2.Text)
+        Assert.Equal("0.5", Form.TextBox2.Text)
         Form.TextBox2.Text = "0.25"
         Form.Button3.PerformClick()
         Assert.Equal("0.25", Game.Floats(&H68F5F0))

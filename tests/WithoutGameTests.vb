@@ -12,7 +12,8 @@ Public Class WithoutGameTests
         Try
             Threading.Thread.Sleep(3000)
             Assert.False(Program.HasExited)
-            Dim Search As Process = Process.Start("xdotool", "search --name ""^VC Utility Tool$""")
+            Dim Search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --pid " & Program.Id) With {
+                .UseShellExecute = False, .RedirectStandardOutput = True})
             Search.WaitForExit()
             Assert.Equal(0, Search.ExitCode)
         Finally
