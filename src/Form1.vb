@@ -17,7 +17,7 @@ Public Class Form1
     ''' Timer1_Tick polls this key-state query instead of handling form key events, so F4 is noticed
     ''' even while another window has focus.
     ''' </summary>
-    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal ByValvkey As Long) As Integer
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal ByValvkey As Integer) As Integer
 
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -30,11 +30,10 @@ Public Class Form1
 
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        If TextBox2.Text = "" Then
+        If Not IsNumeric(TextBox2.Text) Then
             MsgBox("First open GTA Vice City")
             Exit Sub
         End If
-        ' CDbl throws on text that is not a number; only empty text is caught above.
         Dim GGT As Double = CDbl(TextBox2.Text)
         WriteFloat("GTA-vc.exe", &H68F5F0, GGT, &H4)
     End Sub
@@ -46,7 +45,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        If TextBox3.Text = "" Then
+        If Not IsNumeric(TextBox3.Text) Then
             MsgBox("First open GTA Vice City")
             Exit Sub
         End If
@@ -66,7 +65,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
-        If TextBox4.Text = "" Then
+        If Not IsNumeric(TextBox4.Text) Then
             MsgBox("First open GTA Vice City")
             Exit Sub
         End If
@@ -183,22 +182,20 @@ Public Class Form1
 
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         Dim G As Integer
-        If Not (TextBox15.Text = "") Then
-            ' With implicit conversion, text that is not a whole number throws here instead of
-            ' reaching the message below.
+        If IsNumeric(TextBox15.Text) Then
             G = TextBox15.Text
         Else
             MsgBox("No value specified")
             Exit Sub
         End If
-        WriteInteger("GTA-vc.exe", &H86965A, G, &H4)
+        WriteInteger("GTA-vc.exe", &H86965A, G, &H1)
         WriteInteger("GTA-vc.exe", &H86968A, G, &H4)
-        WriteInteger("GTA-vc.exe", &H869659, G, &H4)
+        WriteInteger("GTA-vc.exe", &H869659, G, &H1)
     End Sub
 
     Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         Dim D As Single
-        If Not (TextBox5.Text = "") Then
+        If IsNumeric(TextBox5.Text) Then
             ' Text is converted to Single implicitly and written unchanged to both addresses
             ' below.
             D = (TextBox5.Text)

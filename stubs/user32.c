@@ -9,7 +9,7 @@
 
 /* Nonzero while the key of this virtual-key code (F1 to F24) is down on the X display, whichever
  * window has the focus; 0 for any other code, or with no display. */
-int32_t GetAsyncKeyState(int64_t vkey)
+int32_t GetAsyncKeyState(int32_t vkey)
 {
     static Display *display;
     char keys[32];

@@ -109,10 +109,11 @@ Public Class WithGameTests
         Form.TextBox15.Text = "100"
         Form.Button13.PerformClick()
         Assert.Equal("100", Game.Ask("geti 86968A"))
-        Assert.Equal("100", Game.Ask("geti 869659"))
-        ' The write at 869659 overlaps the one at 86965A but for its fourth byte, which that
-        ' earlier write cleared.
-        Assert.Equal("0", Game.Ask("geti 86965A"))
+        Assert.Equal(100, Game.Ask("geti 869659") And &HFF)
+        ' Only the one byte changes: the three after it keep 12 00 7F.
+        Assert.Equal(CStr(&H7F001264), Game.Ask("geti 86965A"))
+        Form.Button12.PerformClick()
+        Assert.Equal("100", Form.TextBox15.Text)
     End Sub
 
     <Fact>
