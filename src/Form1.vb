@@ -17,7 +17,7 @@ Public Class Form1
     ''' Timer1_Tick polls this key-state query instead of handling form key events, so F4 is noticed
     ''' even while another window has focus.
     ''' </summary>
-    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal ByValvkey As Integer) As Integer
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Integer
 
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -122,7 +122,7 @@ Public Class Form1
     ''' Timer1 is enabled in the designer, so this runs for the form's whole life; each tick that
     ''' sees F4 as nonzero appends one line, so holding the key logs several entries.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As System.Object, ByVale As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Dim G As Double
         Dim GG As Double
         Dim GGG As Double
