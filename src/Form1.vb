@@ -123,29 +123,29 @@ Public Class Form1
     ''' sees F4 as nonzero appends one line, so holding the key logs several entries.
     ''' </summary>
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
-        Dim G As Double
-        Dim GG As Double
-        Dim GGG As Double
+        Dim X As Double
+        Dim Y As Double
+        Dim Z As Double
 
 
         Dim pressed As Boolean = GetAsyncKeyState(Keys.F4) <> 0
         If pressed = True Then
-            G = ReadFloat("GTA-vc.exe", &H7036C0, &H4) 'X 
+            X = ReadFloat("GTA-vc.exe", &H7036C0, &H4)
             ' An X of exactly 0 is treated as no position available and nothing is logged.
-            If G = 0 Then
+            If X = 0 Then
                 Exit Sub
 
             End If
-            GG = ReadFloat("GTA-vc.exe", &H7036C4, &H4)
-            GGG = ReadFloat("GTA-vc.exe", &H7036FC, &H4)
+            Y = ReadFloat("GTA-vc.exe", &H7036C4, &H4)
+            Z = ReadFloat("GTA-vc.exe", &H7036FC, &H4)
 
             If RadioButton1.Checked = True Then
                 ' Scaling multiplies all three values, so an X of 12.5 is shown as 200.
-                G = G * 16
-                GG = GG * 16
-                GGG = GGG * 16
+                X = X * 16
+                Y = Y * 16
+                Z = Z * 16
             End If
-            TextBox1.Text = G & ", " & GG & ", " & GGG
+            TextBox1.Text = X & ", " & Y & ", " & Z
             ' The first entry is copied as is, so the log never starts with a blank line.
             If TextBox7.Text = "" Then
                 TextBox7.Text = TextBox1.Text
