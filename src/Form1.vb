@@ -59,9 +59,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
-        Dim DG As Double
-        DG = ReadFloat("GTA-vc.exe", &H69CBF4, &H4)
-        TextBox4.Text = DG
+        Dim Waves As Double
+        Waves = ReadFloat("GTA-vc.exe", &H69CBF4, &H4)
+        TextBox4.Text = Waves
     End Sub
 
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
@@ -181,31 +181,31 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
-        Dim G As Integer
+        Dim Clarity As Integer
         If IsNumeric(TextBox15.Text) Then
-            G = TextBox15.Text
+            Clarity = TextBox15.Text
         Else
             MsgBox("No value specified")
             Exit Sub
         End If
-        WriteInteger("GTA-vc.exe", &H86965A, G, &H1)
-        WriteInteger("GTA-vc.exe", &H86968A, G, &H4)
-        WriteInteger("GTA-vc.exe", &H869659, G, &H1)
+        WriteInteger("GTA-vc.exe", &H86965A, Clarity, &H1)
+        WriteInteger("GTA-vc.exe", &H86968A, Clarity, &H4)
+        WriteInteger("GTA-vc.exe", &H869659, Clarity, &H1)
     End Sub
 
     Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
-        Dim D As Single
+        Dim Level As Single
         If IsNumeric(TextBox5.Text) Then
             ' Text is converted to Single implicitly and written unchanged to both addresses
             ' below.
-            D = (TextBox5.Text)
+            Level = (TextBox5.Text)
         Else
             MsgBox("No value specified")
             Exit Sub
         End If
 
-        WriteFloat("GTA-vc.exe", &H78D658, D, &H4)
-        WriteFloat("GTA-vc.exe", &H78D65C, D, &H4)
+        WriteFloat("GTA-vc.exe", &H78D658, Level, &H4)
+        WriteFloat("GTA-vc.exe", &H78D65C, Level, &H4)
 
     End Sub
 
