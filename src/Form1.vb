@@ -34,8 +34,7 @@ Public Class Form1
             MsgBox("First open GTA Vice City")
             Exit Sub
         End If
-        Dim GGT As Double = CDbl(TextBox2.Text)
-        WriteFloat("GTA-vc.exe", &H68F5F0, GGT, &H4)
+        WriteFloat("GTA-vc.exe", &H68F5F0, CDbl(TextBox2.Text), &H4)
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
@@ -69,22 +68,17 @@ Public Class Form1
             MsgBox("First open GTA Vice City")
             Exit Sub
         End If
-        Dim FGH As Double
         Dim F As Double
         F = CDbl(TextBox4.Text)
         WriteFloat("GTA-vc.exe", &H69CBF4, F, &H4)
         ' Each address gets a fixed fraction of the entered value; for example, 8 writes 8, 2, 8,
         ' 0.2, 0.2, 1 and 5 in the order below.
-        FGH = F / 4
-        WriteFloat("GTA-vc.exe", &H69CBFC, FGH, &H4)
+        WriteFloat("GTA-vc.exe", &H69CBFC, F / 4, &H4)
         WriteFloat("GTA-vc.exe", &H69CC00, F, &H4)
-        FGH = F / 40
-        WriteFloat("GTA-vc.exe", &H69CD0C, FGH, &H4)
-        WriteFloat("GTA-vc.exe", &H69CD2C, FGH, &H4)
-        FGH = F / 8
-        WriteFloat("GTA-vc.exe", &H69CD3C, FGH, &H4)
-        FGH = F / 1.6
-        WriteFloat("GTA-vc.exe", &H69CD44, FGH, &H4)
+        WriteFloat("GTA-vc.exe", &H69CD0C, F / 40, &H4)
+        WriteFloat("GTA-vc.exe", &H69CD2C, F / 40, &H4)
+        WriteFloat("GTA-vc.exe", &H69CD3C, F / 8, &H4)
+        WriteFloat("GTA-vc.exe", &H69CD44, F / 1.6, &H4)
 
 
     End Sub
@@ -106,9 +100,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
-        Dim D As Integer
-        D = ReadInteger("GTA-vc.exe", &H86965A, 1)
-        TextBox15.Text = D
+        TextBox15.Text = ReadInteger("GTA-vc.exe", &H86965A, 1)
     End Sub
 
     Private Sub CheckBox2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox2.CheckedChanged
@@ -160,9 +152,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
-        Dim BB As Single
-        BB = ReadFloat("GTA-vc.exe", &H78D658, &H4)
-        TextBox5.Text = BB
+        TextBox5.Text = ReadFloat("GTA-vc.exe", &H78D658, &H4)
 
     End Sub
 
@@ -198,7 +188,7 @@ Public Class Form1
         If IsNumeric(TextBox5.Text) Then
             ' Text is converted to Single implicitly and written unchanged to both addresses
             ' below.
-            Level = (TextBox5.Text)
+            Level = TextBox5.Text
         Else
             MsgBox("No value specified")
             Exit Sub
